@@ -1,0 +1,50 @@
+Partial Class ComputerProcessingH30Control
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents PROCESSNO_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents PROCESSNO_2 As System.Windows.Forms.TextBox
+    Friend WithEvents PROCESSNO_3 As System.Windows.Forms.TextBox
+    Friend WithEvents PROCESSNO_4 As System.Windows.Forms.TextBox
+    Friend WithEvents PROCESSNO_5 As System.Windows.Forms.TextBox
+    Friend WithEvents PROCESSNO_6 As System.Windows.Forms.TextBox
+    Friend WithEvents PROCESSNO_7 As System.Windows.Forms.TextBox
+    Friend WithEvents POLYMER As System.Windows.Forms.TextBox
+    Friend WithEvents PRINCIPAL As System.Windows.Forms.TextBox
+    Friend WithEvents MATERIAL As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE1_1 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE1_2 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE1_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents MOSRYO_1 As System.Windows.Forms.TextBox
+    Friend WithEvents MOSRYO_2 As System.Windows.Forms.TextBox
+    Friend WithEvents MOSRYO_3 As System.Windows.Forms.TextBox
+    Friend WithEvents MOSRYO_4 As System.Windows.Forms.TextBox
+    Friend WithEvents MOSRYO_DOD As System.Windows.Forms.TextBox
+    Friend WithEvents MOSRYO_5 As System.Windows.Forms.TextBox
+    Friend WithEvents MOSRYO_6 As System.Windows.Forms.TextBox
+    Friend WithEvents MOSRYO_7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents ZEN_KAKUNIN_1 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_KAKUNIN_2 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_KAKUNIN_3 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_KAKUNIN_4 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_KAKUNIN_DOD As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_KAKUNIN_5 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_KAKUNIN_6 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_KAKUNIN_7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents ZEN_JISSEKI_1 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_JISSEKI_2 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_JISSEKI_3 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_JISSEKI_4 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_JISSEKI_DOD As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_JISSEKI_5 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_JISSEKI_6 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_JISSEKI_7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents ZEN_UKENO_1 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_UKENO_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,52 @@
+Partial Class ComputerProcessingH30Control
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents ZEN_UKENO_3 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_UKENO_4 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_UKENO_5 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_UKENO_6 As System.Windows.Forms.TextBox
+    Friend WithEvents MOSRYO_T As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_KAKUNIN_T As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_JISSEKI_T As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents YOTOCODE2_3 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE2_2 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE2_1 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE3_3 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE3_2 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE3_1 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE4_3 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE4_2 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE4_1 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE5_3 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE5_2 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE5_1 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE6_3 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE6_2 As System.Windows.Forms.TextBox
+    Friend WithEvents YOTOCODE6_1 As System.Windows.Forms.TextBox
+    Friend WithEvents PNL_PROCESSNO As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents PNL_RECORD As System.Windows.Forms.Panel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents ZEN_KAKUNIN As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents ZEN_KANKYO_KAKUNIN_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents ZEN_KANKYO_KAKUNIN_7 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_KANKYO_KAKUNIN_6 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_KANKYO_KAKUNIN_5 As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_KANKYO_KAKUNIN_DOD As System.Windows.Forms.TextBox
+    Friend WithEvents ZEN_KANKYO_KAKUNIN_4 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,30 @@
+Public Class OfferHeaderMiddleControl
+
+    Private Const KAICODE_LENGTH As Integer = 5
+
+
+    Private Const HOJIN_NAME_LENGTH As Integer = 14
+
+
+    Private Const TANTO_CODE_LENGTH As Integer = 4
+
+
+    Private Const TANTO_NAME_LENGTH As Integer = 11
+
+    Public Sub GamenNameDisp()
+        Lbl_syoriYMDisp.Text = Nengetsu
+        ' Names over 19 characters keep the first 19 plus "...", so a 25-character name shows as
+        ' 22.
+        If Moshidesha.Length > 19 Then
+            Lbl_OfferDisp.Text = Moshidesha.Substring(0, 19) + "..."
+        Else
+            Lbl_OfferDisp.Text = Moshidesha
+        End If
+        ' Same rule for the staff name, cut at 15.
+        If Tantosha.Length > 15 Then
+            Lbl_TantoDisp.Text = Tantosha.Substring(0, 15) + "..."
+        Else
+            Lbl_TantoDisp.Text = Tantosha
+        End If
+    End Sub
+End Class
