@@ -585,7 +585,7 @@ Public Class Utils
     ''' </summary>
     ''' <param name="checkString">チェック対象</param>
     Public Function CheckConvUnicodeToEuc(checkString As String) As Boolean
-        For Each chr In checkString.Replace(vbCrLf, "").Replace(vbLf, "").Replace(vbCr, "").ToCharArray
+        For Each chr As Char In checkString.Replace(vbCrLf, "").Replace(vbLf, "").Replace(vbCr, "").ToCharArray
             ' Asc uses the system ANSI code page and gives 63 when a character has no mapping in
             ' it, so any character other than "?" that comes back as 63 cannot be stored and is
             ' rejected.
