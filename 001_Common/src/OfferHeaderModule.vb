@@ -91,7 +91,7 @@ Public Module OfferHeaderModule
     ''' </summary>
     Public ReadOnly Property Moshidesha() As String
         Get
-            Return _hojinName
+            Return _kaiCode & _hojinName
         End Get
     End Property
 

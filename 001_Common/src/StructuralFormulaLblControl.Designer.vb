@@ -309,7 +309,7 @@ Partial Class StructuralFormulaLblControl
         Me.KOZOCODE_24.Multiline = True
         Me.KOZOCODE_24.Name = "KOZOCODE_24"
         Me.KOZOCODE_24.Size = New System.Drawing.Size(24, 36)
-        Me.KOZOCODE_24.TabIndex = 0
+        Me.KOZOCODE_24.TabIndex = 23
         Me.KOZOCODE_24.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'StructuralFormulaLblControl

@@ -6,6 +6,6 @@ Option Explicit On
 Public Class ZalvonoFooterControl
     Public Sub MessaegeDisp(ByRef Message As String)
         '引数のメッセージ
-        Me.Lbl_Footer.Text = "ここに引数からのメッセージを表示。"
+        Me.Lbl_Footer.Text = Message
     End Sub
 End Class

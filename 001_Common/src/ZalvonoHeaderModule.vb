@@ -2,7 +2,7 @@
 ''' Module-level state shared by the whole process. Screen names form a stack keyed 1, 2, 3…, and
 ''' the highest key is the current screen.
 ''' </summary>
-Module ZalvonoHeaderModule
+Public Module ZalvonoHeaderModule
     ''' 個人情報考査ログ出力用の情報を保持する
 
     Private _zalvonoGamenList As Dictionary(Of Integer, String) = New Dictionary(Of Integer, String)()

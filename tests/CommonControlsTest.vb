@@ -1,0 +1,75 @@
+Imports System.Reflection
+Imports Common
+Imports Xunit
+
+Public Class CommonControlsTest
+
+    Friend Shared Function Find(parent As Control, name As String) As Control
+        Return parent.Controls.Find(name, True)(0)
+    End Function
+
+    <Fact>
+    Public Sub OfferHeaderShowsCompanyCodeAndName()
+        OfferHeaderModule.SetMoshidesha("12345", "株式会社テスト")
+        Using large As New OfferHeaderLargeControl, middle As New OfferHeaderMiddleControl
+            large.GamenNameDisp()
+            middle.GamenNameDisp()
+            Assert.Equal("12345株式会社テスト", Find(large, "Lbl_OfferDisp").Text)
+            Assert.Equal("12345株式会社テスト", Find(middle, "Lbl_OfferDisp").Text)
+        End Using
+        ' 会社コード5桁＋法人名14文字を超える分は省略
+        OfferHeaderModule.SetMoshidesha("12345", New String("名"c, 15))
+        Using middle As New OfferHeaderMiddleControl
+            middle.GamenNameDisp()
+            Assert.Equal("12345" & New String("名"c, 14) & "...", Find(middle, "Lbl_OfferDisp").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ZalvonoFooterShowsItsMessage()
+        Using footer As New ZalvonoFooterControl
+            footer.MessaegeDisp("登録しました。")
+            Assert.Equal("登録しました。", Find(footer, "Lbl_Footer").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ZalvonoHeaderModuleIsUsableFromAnotherProgram()
+        Dim gamenId As String = Constants.EXAMINATION_GAMEN.Keys.First
+        ZalvonoHeaderModule.setZalvonoGamen(gamenId)
+        Assert.Equal(Constants.EXAMINATION_GAMEN(gamenId), ZalvonoHeaderModule.ZalvonoGamenList.Values.Last)
+        ZalvonoHeaderModule.delZalvonoGamen()
+    End Sub
+
+    <Theory>
+    <InlineData("ZEN_KAKUNIN_T")>
+    <InlineData("ZEN_JISSEKI_T")>
+    <InlineData("ZEN_KANKYO_KAKUNIN_T")>
+    <InlineData("ZEN_KANKYO_JISSEKI_T")>
+    Public Sub SignBoxesTakeOnlyPlusAndMinus(boxName As String)
+        Using control As New ComputerProcessingH30Control
+            Dim box As Control = Find(control, boxName)
+            Assert.False(PressKey(box, "+"c))
+            Assert.False(PressKey(box, "-"c))
+            Assert.True(PressKey(box, "5"c))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Raises KeyPress on the box as typing does; True when the key is swallowed.
+    ''' </summary>
+    Private Shared Function PressKey(box As Control, key As Char) As Boolean
+        Dim e As New KeyPressEventArgs(key)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {e})
+        Return e.Handled
+    End Function
+
+    <Fact>
+    Public Sub StructuralFormulaTabGoesFromBox23ToBox24()
+        Using control As New StructuralFormulaLblControl
+            Assert.Same(Find(control, "KOZOCODE_24"), control.GetNextControl(Find(control, "KOZOCODE_23"), True))
+            Assert.Same(Find(control, "KOZOCODE_1"), control.GetNextControl(Nothing, True))
+        End Using
+    End Sub
+
+End Class
