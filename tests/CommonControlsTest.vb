@@ -2,6 +2,9 @@ Imports System.Reflection
 Imports Common
 Imports Xunit
 
+' Windows Forms controls are made on one thread at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class CommonControlsTest
 
     Friend Shared Function Find(parent As Control, name As String) As Control
