@@ -8,8 +8,8 @@ Imports System.Web
 ''' </summary>
 Public Class HojinInfo
 
-    ' 法人インフォデータ取得URL
-    Private Const URL As String = "https://api.hojin-info.go.jp/sparql?default-graph-uri=&query="
+    ' 法人インフォデータ取得URL（呼出し元プログラムの設定 HojinInfoUrl があればその値）
+    Private Shared ReadOnly URL As String = If(System.Configuration.ConfigurationManager.AppSettings("HojinInfoUrl"), "https://api.hojin-info.go.jp/sparql?default-graph-uri=&query=")
     ' 法人インフォデータ取得URL後半部分
     Private Const FORMAT_AND_TIMEOUT As String = "&format=text%2Fcsv &timeout=0"
 
