@@ -75,4 +75,47 @@ Public Class CommonControlsTest
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ComputerProcessingValuesComeBackThroughGet()
+        Using control As New ComputerProcessingH30Control
+            control.SetProcessNo("1234567")
+            control.SetMosryo("1234567")
+            control.SetUkeno("45")
+            Assert.Equal("1234567", control.GetProcessNo())
+            Assert.Equal("1234.567", control.GetMosryo())
+            Assert.Equal("45".PadLeft(19), control.GetUkeno())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InputControlsSplitAndJoinTheirValue()
+        Using processNo As New ProcessNoInputControl, kozo As New StructuralFormulaLblControl
+            processNo.ProcessNo = "1234567"
+            Assert.Equal("3", Find(processNo, "PROCESSNO_3").Text)
+            Assert.Equal("1234567", processNo.ProcessNo)
+            kozo.KozoCode = "123456789012345678901234"
+            Assert.Equal("4", Find(kozo, "KOZOCODE_24").Text)
+            Assert.Equal("123456789012345678901234", kozo.KozoCode)
+        End Using
+        Using number As New NumberInput With {.IntPartLength = 3, .DecPartLength = 2}
+            number.Text = "12"
+            Assert.True(PressKey(number, "a"c))
+            Assert.False(PressKey(number, "."c))
+            number.Text = "12.5"
+            Assert.True(PressKey(number, "."c))
+            Assert.False(PressKey(number, "3"c))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RadioButtonCellsFormatOneAndZeroAsChecked()
+        Using grid As New DataGridView With {.AllowUserToAddRows = False}
+            grid.Columns.Add(New DataGridViewRadioButtonColumn)
+            grid.Rows.Add(CObj(1))
+            grid.Rows.Add(CObj(0))
+            Assert.Equal(True, grid.Rows(0).Cells(0).FormattedValue)
+            Assert.Equal(False, grid.Rows(1).Cells(0).FormattedValue)
+        End Using
+    End Sub
+
 End Class

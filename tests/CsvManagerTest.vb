@@ -20,4 +20,26 @@ Public Class CsvManagerTest
         Assert.Equal(expected, File.ReadAllBytes(path))
     End Sub
 
+    <Fact>
+    Public Sub CreateCsvMG018WritesSummaryThenDetail()
+        Dim dt As New DataTable
+        For i As Integer = 0 To 10
+            dt.Columns.Add("見出" & i)
+        Next
+        dt.Columns.Add("名称")
+        dt.Columns.Add("数量")
+        dt.Rows.Add(Enumerable.Range(0, 11).Select(Function(i) CObj("v" & i)).Concat({"A""B", "1"}).ToArray())
+        dt.Rows.Add(Enumerable.Range(0, 11).Select(Function(i) CObj("w" & i)).Concat({"C", "2"}).ToArray())
+        Dim path As String = IO.Path.GetTempFileName()
+
+        Assert.True(New CsvManager().CreateCsvMG018(dt, path))
+
+        Dim quoted = Function(values As IEnumerable(Of String)) String.Join(",", values.Select(Function(v) """" & v & """"))
+        Dim expected As Byte() = Encoding.GetEncoding("Shift_JIS").GetBytes(
+            quoted(Enumerable.Range(0, 11).Select(Function(i) i.ToString)) & vbCrLf &
+            quoted(Enumerable.Range(0, 11).Select(Function(i) "v" & i)) & vbCrLf &
+            """名称"",""数量""" & vbCrLf & """A""""B"",""1""" & vbCrLf & """C"",""2""")
+        Assert.Equal(expected, File.ReadAllBytes(path))
+    End Sub
+
 End Class

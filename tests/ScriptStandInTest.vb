@@ -9,6 +9,10 @@ Imports Xunit
 Public Class ScriptStandInTest
 
     Shared Sub New()
+        LayScripts()
+    End Sub
+
+    Friend Shared Sub LayScripts()
         Dim stubs As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs")
         For Each name As String In {"MolDrawing.cmd", "SmilesTrance.cmd"}
             File.Copy(Path.Combine(stubs, name), name, True)
