@@ -104,6 +104,27 @@ Public Class CommonControlsTest
             number.Text = "12.5"
             Assert.True(PressKey(number, "."c))
             Assert.False(PressKey(number, "3"c))
+            ' A full part still takes the point, BackSpace and digits for the other part.
+            number.Text = "123"
+            Assert.False(PressKey(number, "."c))
+            Assert.False(PressKey(number, CChar(vbBack)))
+            number.Text = "123.4"
+            number.SelectionStart = 5
+            Assert.False(PressKey(number, "5"c))
+            number.Text = "12.34"
+            number.SelectionStart = 0
+            Assert.False(PressKey(number, "1"c))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub YotoCodeSetByCodeLeavesFocusWhereItIs()
+        Using form As New Form, yoto As New YotoCodeInputControl, other As New TextBox With {.Top = 40}
+            form.Controls.AddRange({yoto, other})
+            form.Show()
+            other.Focus()
+            yoto.YotoCode1 = "1"
+            Assert.True(other.Focused)
         End Using
     End Sub
 

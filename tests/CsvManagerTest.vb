@@ -40,6 +40,12 @@ Public Class CsvManagerTest
             quoted(Enumerable.Range(0, 11).Select(Function(i) "v" & i)) & vbCrLf &
             """名称"",""数量""" & vbCrLf & """A""""B"",""1""" & vbCrLf & """C"",""2""")
         Assert.Equal(expected, File.ReadAllBytes(path))
+
+        ' A table too narrow for the summary fails, and the file is not left open.
+        Dim narrow As New DataTable
+        narrow.Columns.Add("見出")
+        Assert.False(New CsvManager().CreateCsvMG018(narrow, path))
+        File.WriteAllText(path, "")
     End Sub
 
 End Class

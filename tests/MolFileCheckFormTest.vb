@@ -31,6 +31,12 @@ Public Class MolFileCheckFormTest
         Assert.Contains("   →  " & copied, log)
         Assert.True(File.Exists(Path.Combine("TMP", "tmp.png")))
 
+        ' A copy that the output folder refuses is logged as an error, and the offer number stays.
+        CommonControlsTest.Find(form, "FOLDER_PATH").Text = "/sys"
+        CType(CommonControlsTest.Find(form, "CHECK_BTN"), Button).PerformClick()
+        Assert.Equal("0002", CommonControlsTest.Find(form, "MOSHIDENO").Text)
+        Assert.Contains("[チェック結果] Error", CommonControlsTest.Find(form, "LOG").Text)
+
         form.Close()
         Assert.False(Directory.Exists("TMP"))
     End Sub

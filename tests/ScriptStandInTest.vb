@@ -23,6 +23,10 @@ Public Class ScriptStandInTest
     <Fact>
     Public Sub SmilesTranceGivesTheSmilesOfTheMolFile()
         Assert.Equal("CCO", SmilesTrance.SmilesTranceForMol(MolFileCheckCommonTest.WriteMol(MolFileCheckCommonTest.ETHANOL)))
+        ' Two conversions in the same second each keep their own work folder.
+        Dim mol As String = MolFileCheckCommonTest.WriteMol(MolFileCheckCommonTest.ETHANOL)
+        Dim calls = {Task.Run(Function() SmilesTrance.SmilesTranceForMol(mol)), Task.Run(Function() SmilesTrance.SmilesTranceForMol(mol))}
+        Assert.Equal({"CCO", "CCO"}, Task.WhenAll(calls).Result)
     End Sub
 
     <Fact>

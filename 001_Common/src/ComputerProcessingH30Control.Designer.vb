@@ -1314,6 +1314,7 @@ Partial Class ComputerProcessingH30Control
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(22, 36)
         Me.TextBox7.TabIndex = 149
+        Me.TextBox7.TabStop = False
         Me.TextBox7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'ZEN_KANKYO_KAKUNIN_3

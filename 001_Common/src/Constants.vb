@@ -2588,7 +2588,7 @@ Public Class Constants
         {MSG_FILE_WARNING_SFW003, "申請ID＝%1の申出書ファイルがありません｡"},
         {MSG_FILE_WARNING_SFW006, "申請ID＝%1は古いバージョンの申出ファイルです。"},
         {MSG_FILE_WARNING_SFW007, "申請ID＝%1の構造式画像ファイルがありません｡"},
-        {MSG_FILE_WARNING_SFW008, "[%1]会社コード＝%1、申出番号＝%2は既に提出済みのため受付を拒否しました。"},
+        {MSG_FILE_WARNING_SFW008, "[%1]会社コード＝%2、申出番号＝%3は既に提出済みのため受付を拒否しました。"},
         {MSG_FILE_WARNING_SFW009, "ファイルが開けません　：%1"},
         {MSG_FILE_WARNING_SFW010, "申請ID=%1は登録されていない処理番号が使用されています。"},
         {MSG_FILE_WARNING_SFW013, "申請ID＝%1のmolファイルコード変換に失敗しました。"},

@@ -9,9 +9,10 @@ Public Class CsvManager
     ''' Returns False after logging any exception, otherwise True.
     ''' </summary>
     Public Function CreateCsv(dt As DataTable, csvPath As String, Optional ByVal isAppend As Boolean = False) As Boolean
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
             Dim enc As Encoding = Encoding.GetEncoding("Shift_JIS")
-            Dim sw As System.IO.StreamWriter = New System.IO.StreamWriter(csvPath, isAppend, enc)
+            sw = New System.IO.StreamWriter(csvPath, isAppend, enc)
             Dim colCount As Integer = dt.Columns.Count
             Dim lastColIndex As Integer = colCount - 1
 
@@ -75,6 +76,8 @@ Public Class CsvManager
         Catch ex As Exception
             LogManager._logger.ErrorFormat(LogManager.MSG_EXCEPTION_FORMAT, Reflection.MethodBase.GetCurrentMethod().Name, ex.Message, ex.StackTrace)
             Return False
+        Finally
+            If sw IsNot Nothing Then sw.Close()
         End Try
 
         Return True
@@ -86,9 +89,10 @@ Public Class CsvManager
     ''' exception is caught and False is returned.
     ''' </summary>
     Public Function CreateCsvMG018(dt As DataTable, csvPath As String, Optional ByVal isAppend As Boolean = False) As Boolean
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
             Dim enc As Encoding = Encoding.GetEncoding("Shift_JIS")
-            Dim sw As System.IO.StreamWriter = New System.IO.StreamWriter(csvPath, isAppend, enc)
+            sw = New System.IO.StreamWriter(csvPath, isAppend, enc)
             Dim colCount As Integer = dt.Columns.Count
             Dim lastColIndex As Integer = colCount - 1
 
@@ -168,6 +172,8 @@ Public Class CsvManager
         Catch ex As Exception
             LogManager._logger.ErrorFormat(LogManager.MSG_EXCEPTION_FORMAT, Reflection.MethodBase.GetCurrentMethod().Name, ex.Message, ex.StackTrace)
             Return False
+        Finally
+            If sw IsNot Nothing Then sw.Close()
         End Try
 
         Return True

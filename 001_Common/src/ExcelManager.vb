@@ -86,7 +86,7 @@ Public Class ExcelManager
         Dim i As Integer = 1
         ' The name match is exact and case-sensitive, and the first match wins. If nothing
         ' matches, the result is Nothing.
-        For Each sheet In workbook.Sheets
+        For Each sheet In workbook.Worksheets
             If sheetName.Equals(sheet.Name) Then
                 Return workbook.Worksheets(i)
             End If

@@ -15,7 +15,7 @@ Public Class MolDrawing
     Public Shared Sub Drawing(molFilePath As String, outputFilePath As String)
 
         'Trace実行
-        Dim p As New Process
+        Dim p As Process
         Dim startInfo = New ProcessStartInfo()
 
         startInfo.FileName = FILE_PATH
@@ -29,6 +29,7 @@ Public Class MolDrawing
         p = System.Diagnostics.Process.Start(startInfo)
         ' プロセスの終了を待つ
         p.WaitForExit()
+        p.Close()
 
     End Sub
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Both lengths start at 0, which refuses every key, so set IntPartLength and DecPartLength before
+''' Both lengths start at 0, which refuses every digit, so set IntPartLength and DecPartLength before
 ''' use.
 ''' </summary>
 Public Class NumberInput
@@ -45,6 +45,7 @@ Public Class NumberInput
             Select Case e.KeyChar
                 Case KEY_DELIMITER
                 Case KEY_BS
+                    Exit Sub
                 Case Else
                     e.Handled = True
                     Exit Sub
@@ -65,13 +66,13 @@ Public Class NumberInput
         ' InStr is 1-based. For "12.3" it returns 3, so Substring(0, 2) is "12" and Substring(3)
         ' is "3".
         NewCaret = InStr(Me.Text, DECIMAL_DELIMITER)
-        ' Limits are checked on the current text and ignore caret and selection. The +1 counts the
-        ' key being typed, BackSpace included.
+        ' Only the part that holds the caret is checked, on the current text and ignoring the
+        ' selection. The +1 counts the key being typed.
         If NewCaret > 0 Then
             '整数部の長さを超えていないかチェック
             '小数点部を除く
             '１文字作り終えているので、+1
-            If Me.Text.Substring(0, NewCaret - 1).Length + 1 > IntPartLength Then
+            If Me.SelectionStart < NewCaret AndAlso Me.Text.Substring(0, NewCaret - 1).Length + 1 > IntPartLength Then
                 e.Handled = True
                 Exit Sub
             End If
@@ -79,7 +80,7 @@ Public Class NumberInput
             '整数部を除く
             '１文字作り終えているので、+1
             If NewCaret > 0 Then
-                If Me.Text.Substring(NewCaret).Length + 1 > DecPartLength Then
+                If Me.SelectionStart >= NewCaret AndAlso Me.Text.Substring(NewCaret).Length + 1 > DecPartLength Then
                     e.Handled = True
                     Exit Sub
                 End If
@@ -87,9 +88,9 @@ Public Class NumberInput
             '小数点を含めない時の長さで比較
         Else
             '１文字作りおえているので、+1
-            If Me.Text.Length + 1 > IntPartLength Then
-                ' Without a dot, the text may hold at most IntPartLength characters. With 3, "123"
-                ' refuses the next key.
+            If e.KeyChar <> KEY_DELIMITER AndAlso Me.Text.Length + 1 > IntPartLength Then
+                ' Without a dot, the text may hold at most IntPartLength digits. With 3, "123"
+                ' refuses the next digit but takes the decimal point.
                 e.Handled = True
             End If
         End If

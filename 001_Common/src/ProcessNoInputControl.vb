@@ -110,7 +110,8 @@ Public Class ProcessNoInputControl
         Set(ByVal value As String)
             ' value needs at least 7 characters or Substring throws, and characters after the 7th
             ' are dropped. A space is written as a space, so an empty box read as " " does not
-            ' come back empty. Each changed box raises CODE_TextChanged.
+            ' come back empty. Each changed box raises CODE_TextChanged, which moves focus only
+            ' from the focused box.
             Me.PROCESSNO_1.Text = value.Substring(0, 1)
             Me.PROCESSNO_2.Text = value.Substring(1, 1)
             Me.PROCESSNO_3.Text = value.Substring(2, 1)
@@ -122,6 +123,8 @@ Public Class ProcessNoInputControl
     End Property
 
     Private Sub CODE_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PROCESSNO_1.TextChanged, PROCESSNO_2.TextChanged, PROCESSNO_3.TextChanged, PROCESSNO_4.TextChanged, PROCESSNO_5.TextChanged, PROCESSNO_6.TextChanged, PROCESSNO_7.TextChanged
+        ' Text set by code into a box without focus moves nothing.
+        If Not CType(sender, System.Windows.Forms.TextBox).Focused Then Return
         If keyClickFlg = True Then
             keyClickFlg = False
             Return
@@ -151,9 +154,9 @@ Public Class ProcessNoInputControl
     End Sub
 
     Private Sub PROCESSNO_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PROCESSNO_1.KeyPress, PROCESSNO_2.KeyPress, PROCESSNO_3.KeyPress, PROCESSNO_4.KeyPress, PROCESSNO_5.KeyPress, PROCESSNO_6.KeyPress, PROCESSNO_7.KeyPress
-        ' Keys are not filtered in this class. A box that already has a character sets the flag,
-        ' so overwriting keeps focus here.
-        If CType(sender, System.Windows.Forms.TextBox).Text.Length > 0 AndAlso e.KeyChar <> Microsoft.VisualBasic.ChrW(Keys.Back) Then
+        ' Keys are not filtered in this class. A character typed over the selected text sets the
+        ' flag, so overwriting keeps focus here.
+        If CType(sender, System.Windows.Forms.TextBox).SelectionLength > 0 AndAlso Not Char.IsControl(e.KeyChar) Then
             keyClickFlg = True
         End If
     End Sub

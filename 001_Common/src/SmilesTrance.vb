@@ -21,9 +21,9 @@ Public Class SmilesTrance
         Dim FoulderPath As String = String.Empty
 
         Try
-            ' The folder name has one-second resolution, so each call within a different second
-            ' gets its own folder under the temp path.
-            FoulderPath = System.IO.Path.Combine(System.IO.Path.GetTempPath, "FSM" + DateTime.Now.ToString("yyyyMMddHHmmss"))
+            ' The time and a new GUID in the folder name give each call its own folder under the
+            ' temp path.
+            FoulderPath = System.IO.Path.Combine(System.IO.Path.GetTempPath, "FSM" + DateTime.Now.ToString("yyyyMMddHHmmss") + Guid.NewGuid().ToString("N"))
             System.IO.Directory.CreateDirectory(FoulderPath)
 
             _outputFilePath = System.IO.Path.Combine(FoulderPath, "smiles.csv")
@@ -62,14 +62,15 @@ Public Class SmilesTrance
     Private Shared Sub Trance(moFolderPath As String, outputFilePath As String)
 
         'Trace実行
-        Dim p As New Process
+        Dim p As Process
         p = System.Diagnostics.Process.Start(New ProcessStartInfo() With {
                                                 .FileName = FILE_PATH,
-                                                .Arguments = moFolderPath + " " + outputFilePath,
+                                                .Arguments = """" + moFolderPath + """ """ + outputFilePath + """",
                                                 .CreateNoWindow = True,
                                                 .UseShellExecute = False})
         ' プロセスの終了を待つ
         p.WaitForExit()
+        p.Close()
 
     End Sub
 

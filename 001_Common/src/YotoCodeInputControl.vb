@@ -75,9 +75,9 @@ Public Class YotoCodeInputControl
             RemoveHandler YOTOCODE_3.KeyPress, AddressOf ZeroToNine_KeyPress
             AddHandler YOTOCODE_3.KeyPress, AddressOf ZeroToNine_KeyPress
         End If
-        ' A key typed into a box that already has text makes the next TextChanged skip the focus
+        ' A key typed over the selected text of a box makes the next TextChanged skip the focus
         ' move.
-        If CType(sender, TextBox).Text.Length > 0 AndAlso e.KeyChar <> vbBack Then keyClickFlg = True
+        If CType(sender, TextBox).SelectionLength > 0 AndAlso e.KeyChar <> vbBack Then keyClickFlg = True
 
     End Sub
 
@@ -86,13 +86,15 @@ Public Class YotoCodeInputControl
             e.Handled = True
             Return
         End If
-        If CType(sender, TextBox).Text.Length > 0 AndAlso e.KeyChar <> vbBack Then keyClickFlg = True
+        If CType(sender, TextBox).SelectionLength > 0 AndAlso e.KeyChar <> vbBack Then keyClickFlg = True
     End Sub
 
     ''' <summary>
     ''' Non-empty text moves forward, empty text moves backward; the flag suppresses this once.
+    ''' Text set by code into a box without focus moves nothing.
     ''' </summary>
     Private Sub CODE_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YOTOCODE_2.TextChanged, YOTOCODE_1.TextChanged, YOTOCODE_3.TextChanged
+        If Not CType(sender, TextBox).Focused Then Return
         If keyClickFlg Then
             keyClickFlg = False
             Return

@@ -119,6 +119,9 @@ Public Class molFileCheck
             MessageBox.Show(Messages.MESSAGES("CGE007"))
             copyError = FileCopyError.ACCESS_ERROR
         Catch ex As Exception
+            ' Any other failure, such as a copy that the output folder refuses, is logged as an error.
+            checkResult = "Error"
+            errorMessage.Append(ex.Message)
         Finally
             ' Runs on every path, including each Exit Sub above. LOG.Text is replaced rather than
             ' appended, so the history is re-added in full below.
@@ -301,6 +304,8 @@ Public Class molFileCheck
 
     End Sub
     Private Function OutputMolPic(ukeno As String) As Boolean
+        Dim img As Bitmap = Nothing
+        Dim g As Graphics = Nothing
 
         Try
             ' 構造式画像に受付番号を書き込んで出力先に保存
@@ -311,8 +316,8 @@ Public Class molFileCheck
             End If
             ' The Bitmap holds the temp file open until disposed. It must be released before the
             ' next check deletes the temp folder.
-            Dim img As Bitmap = New Bitmap(picFullPath)
-            Dim g As Graphics = Graphics.FromImage(img)
+            img = New Bitmap(picFullPath)
+            g = Graphics.FromImage(img)
 
             Dim mozi As Font = New Font("ＭＳ Ｐゴシック", 12)
             ' The label is drawn at the top-left corner, over the structure image.
@@ -324,6 +329,8 @@ Public Class molFileCheck
             img.Dispose()
             Return True
         Catch ex As Exception
+            If g IsNot Nothing Then g.Dispose()
+            If img IsNot Nothing Then img.Dispose()
             MessageBox.Show(ex.Message)
             Return False
         End Try
