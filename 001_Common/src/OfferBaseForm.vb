@@ -34,7 +34,7 @@ Public Class OfferBaseForm
             LogManager._logger.ErrorFormat("{0} Message：{1}", methodName, ex.resultMessage)
             ' The message passes through Utils.CutOverLines with 21 only for display; the log
             ' entry keeps it unchanged.
-            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, 21), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, Constants.DISP_MESSAGE_LINES), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             ' Unexpected exceptions log message and stack trace; the user sees only the fixed text
             ' pointing to the log.
@@ -54,7 +54,7 @@ Public Class OfferBaseForm
 
         Catch ex As BusinessException
             LogManager._logger.ErrorFormat("{0} Message：{1}", methodName, ex.resultMessage)
-            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, 21), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, Constants.DISP_MESSAGE_LINES), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             LogManager._logger.ErrorFormat("{0} Message：{1}" & ControlChars.NewLine &
                                            "StackTrace：" & ControlChars.NewLine &
@@ -68,7 +68,7 @@ Public Class OfferBaseForm
             procDgt.Invoke(sender, e)
         Catch ex As BusinessException
             LogManager._logger.ErrorFormat("{0} Message：{1}", methodName, ex.resultMessage)
-            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, 21), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, Constants.DISP_MESSAGE_LINES), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             LogManager._logger.ErrorFormat("{0} Message：{1}" & ControlChars.NewLine &
                                            "StackTrace：" & ControlChars.NewLine &
@@ -82,7 +82,7 @@ Public Class OfferBaseForm
 
         Catch ex As BusinessException
             LogManager._logger.ErrorFormat("{0} Message：{1}", methodName, ex.resultMessage)
-            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, 21), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, Constants.DISP_MESSAGE_LINES), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             LogManager._logger.ErrorFormat("{0} Message：{1}" & ControlChars.NewLine &
                                            "StackTrace：" & ControlChars.NewLine &

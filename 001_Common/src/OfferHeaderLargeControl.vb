@@ -31,15 +31,15 @@ Public Class OfferHeaderLargeControl
         Me.Lbl_syoriYMDisp.Text = OfferHeaderModule.Nengetsu
 
         ' A 30-character name shows its first 28 plus "...", 31 characters in all.
-        If OfferHeaderModule.Moshidesha.Length > 28 Then
-            Me.Lbl_OfferDisp.Text = OfferHeaderModule.Moshidesha.Substring(0, 28) + "..."
+        If OfferHeaderModule.Moshidesha.Length > KAICODE_LENGTH + HOJIN_NAME_LENGTH Then
+            Me.Lbl_OfferDisp.Text = OfferHeaderModule.Moshidesha.Substring(0, KAICODE_LENGTH + HOJIN_NAME_LENGTH) + "..."
         Else
             Me.Lbl_OfferDisp.Text = OfferHeaderModule.Moshidesha
         End If
 
         ' The staff label is narrower, so the limit here is 22.
-        If OfferHeaderModule.Tantosha.Length > 22 Then
-            Me.Lbl_TantoDisp.Text = OfferHeaderModule.Tantosha.Substring(0, 22) + "..."
+        If OfferHeaderModule.Tantosha.Length > TANTO_CODE_LENGTH + TANTO_NAME_LENGTH Then
+            Me.Lbl_TantoDisp.Text = OfferHeaderModule.Tantosha.Substring(0, TANTO_CODE_LENGTH + TANTO_NAME_LENGTH) + "..."
         Else
             Me.Lbl_TantoDisp.Text = OfferHeaderModule.Tantosha
         End If

@@ -15,7 +15,7 @@ Public Module OfferHeaderModule
     ''' <summary>
     ''' オファーシステムバージョン
     ''' </summary>
-    Private _version As String = "Version：7.02.00"
+    Private _version As String = "Version：" & Constants.OFFER_VERSION
 
     ''' <summary>
     ''' 年

@@ -116,7 +116,7 @@ Public Class YotoCodeInputControl
 
     Private Sub CODE_Enter(sender As Object, e As EventArgs) Handles YOTOCODE_1.Enter, YOTOCODE_2.Enter, YOTOCODE_3.Enter
         CType(sender, TextBox).SelectAll()
-        If (MouseButtons <> 0) Then
+        If (MouseButtons <> MouseButtons.None) Then
             mouceFlg = True
         End If
     End Sub

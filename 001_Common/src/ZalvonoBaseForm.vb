@@ -43,7 +43,7 @@ Public Class ZalvonoBaseForm
             LogManager._logger.ErrorFormat("{0} Message：{1}", methodName, ex.resultMessage)
             ' The business message passes through Utils.CutOverLines with 21 only for display;
             ' the log entry above keeps it unchanged.
-            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, 21), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, Constants.DISP_MESSAGE_LINES), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             ' Only unexpected exceptions log a stack trace; the user never sees the message or
             ' trace, only the fixed text.
@@ -63,7 +63,7 @@ Public Class ZalvonoBaseForm
 
         Catch ex As BusinessException
             LogManager._logger.ErrorFormat("{0} Message：{1}", methodName, ex.resultMessage)
-            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, 21), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, Constants.DISP_MESSAGE_LINES), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             LogManager._logger.ErrorFormat("{0} Message：{1}" & ControlChars.NewLine &
                                            "StackTrace：" & ControlChars.NewLine &
@@ -80,7 +80,7 @@ Public Class ZalvonoBaseForm
             procDgt.Invoke(sender, e)
         Catch ex As BusinessException
             LogManager._logger.ErrorFormat("{0} Message：{1}", methodName, ex.resultMessage)
-            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, 21), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, Constants.DISP_MESSAGE_LINES), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             LogManager._logger.ErrorFormat("{0} Message：{1}" & ControlChars.NewLine &
                                            "StackTrace：" & ControlChars.NewLine &
@@ -97,7 +97,7 @@ Public Class ZalvonoBaseForm
 
         Catch ex As BusinessException
             LogManager._logger.ErrorFormat("{0} Message：{1}", methodName, ex.resultMessage)
-            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, 21), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, Constants.DISP_MESSAGE_LINES), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             LogManager._logger.ErrorFormat("{0} Message：{1}" & ControlChars.NewLine &
                                            "StackTrace：" & ControlChars.NewLine &
@@ -111,7 +111,7 @@ Public Class ZalvonoBaseForm
             procDgt.Invoke(sender, e)
         Catch ex As BusinessException
             LogManager._logger.ErrorFormat("{0} Message：{1}", methodName, ex.resultMessage)
-            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, 21), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, Constants.DISP_MESSAGE_LINES), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             LogManager._logger.ErrorFormat("{0} Message：{1}" & ControlChars.NewLine &
                                            "StackTrace：" & ControlChars.NewLine &
@@ -125,7 +125,7 @@ Public Class ZalvonoBaseForm
             procDgt.Invoke(sender, e)
         Catch ex As BusinessException
             LogManager._logger.ErrorFormat("{0} Message：{1}", methodName, ex.resultMessage)
-            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, 21), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, Constants.DISP_MESSAGE_LINES), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             LogManager._logger.ErrorFormat("{0} Message：{1}" & ControlChars.NewLine &
                                            "StackTrace：" & ControlChars.NewLine &
@@ -139,7 +139,7 @@ Public Class ZalvonoBaseForm
             procDgt.Invoke(sender, e)
         Catch ex As BusinessException
             LogManager._logger.ErrorFormat("{0} Message：{1}", methodName, ex.resultMessage)
-            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, 21), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Utils.CutOverLines(ex.resultMessage, Constants.DISP_MESSAGE_LINES), WARN_MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             LogManager._logger.ErrorFormat("{0} Message：{1}" & ControlChars.NewLine &
                                            "StackTrace：" & ControlChars.NewLine &

@@ -142,7 +142,7 @@ Public Class molFileCheck
                         If Integer.Parse(MOSHIDENO.Text) + 1 > 9999 Then
                             MOSHIDENO.Text = "0001"
                         Else
-                            MOSHIDENO.Text = (Integer.Parse(MOSHIDENO.Text) + 1).ToString.PadLeft(4, "0"c)
+                            MOSHIDENO.Text = (Integer.Parse(MOSHIDENO.Text) + 1).ToString.PadLeft(MOSHIDENO_LENGTH, "0"c)
                         End If
                     Case FileCopyError.ACCESS_ERROR
                         LOG.AppendText(Messages.MESSAGES("CGE007"))
