@@ -185,21 +185,15 @@ Partial Public Class ComputerProcessingH30Control
     ''' field, without splitting it.
     ''' </summary>
     Public Sub SetPolymer(ByVal value As String)
-        Dim setValue As String = GetStringByLength(value, 1, True, " "c)
-
-        Me.RecordPolymer = setValue
+        Me.RecordPolymer = GetStringByLength(value, 1, True, " "c)
     End Sub
 
     Public Sub SetPrincipal(ByVal value As String)
-        Dim setValue As String = GetStringByLength(value, 1, True, " "c)
-
-        Me.RecordPrincipal = setValue
+        Me.RecordPrincipal = GetStringByLength(value, 1, True, " "c)
     End Sub
 
     Public Sub SetMaterial(ByVal value As String)
-        Dim setValue As String = GetStringByLength(value, 1, True, " "c)
-
-        Me.RecordMaterial = setValue
+        Me.RecordMaterial = GetStringByLength(value, 1, True, " "c)
     End Sub
 #End Region
 
@@ -326,9 +320,7 @@ Partial Public Class ComputerProcessingH30Control
     ''' fills.
     ''' </summary>
     Public Sub SetZenKajisseki(ByVal value As String)
-        Dim setValue As String = GetStringByLength(value, 1, True, " "c)
-
-        Me.ZenKakunin = setValue
+        Me.ZenKakunin = GetStringByLength(value, 1, True, " "c)
     End Sub
 
     ''' <summary>

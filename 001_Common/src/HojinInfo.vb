@@ -57,7 +57,6 @@ Public Class HojinInfo
         Dim RES As Net.WebResponse
         Dim sparql As String
         Dim request As Net.WebRequest
-        Dim str As String
         Dim keyStr() As String
 
         ' 法人番号をキーとした法人基本情報の取得
@@ -112,8 +111,7 @@ Public Class HojinInfo
         ' Quotes are removed before splitting on commas. Only the first two pieces are used as
         ' name and address.
         TEMP = TEMP.Replace("""", "")
-        str = TEMP
-        keyStr = str.Split(","c)
+        keyStr = TEMP.Split(","c)
 
         ' hojinInfo is left untouched when this returns.
         If keyStr.Length < 2 Then
@@ -174,8 +172,7 @@ Public Class HojinInfo
             Return GET_INFO_RESULT.OK
         Else
             TEMP = TEMP.Replace("""", "")
-            str = TEMP
-            keyStr = str.Split("　"c)
+            keyStr = TEMP.Split("　"c)
 
             If keyStr.Length < 2 Then
                 ' 苗字＆代表者が分割できない場合は、代表者データなし

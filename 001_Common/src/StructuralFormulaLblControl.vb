@@ -299,12 +299,11 @@ Public Class StructuralFormulaLblControl
     ''' </summary>
     Public Property KozoCode() As String
         Get
-            Dim returnkozocode As String = String.Empty
             ' PadLeft(1) turns an empty box into one space so that later characters keep their
             ' positions. It never shortens, so a box holding "AB" pushes every later character one
             ' place right. For example, boxes "A", "", "C" begin the result as "A C". The result
             ' is exactly 24 characters long only while each box holds at most one character.
-            returnkozocode = KOZOCODE_1.Text.PadLeft(1) _
+            Return KOZOCODE_1.Text.PadLeft(1) _
             + KOZOCODE_2.Text.PadLeft(1) _
             + KOZOCODE_3.Text.PadLeft(1) _
             + KOZOCODE_4.Text.PadLeft(1) _
@@ -328,9 +327,6 @@ Public Class StructuralFormulaLblControl
             + KOZOCODE_22.Text.PadLeft(1) _
             + KOZOCODE_23.Text.PadLeft(1) _
             + KOZOCODE_24.Text.PadLeft(1)
-            ' Writing this value back through the setter leaves each box as it was, except that an
-            ' empty box becomes a single space.
-            Return returnkozocode
         End Get
         Set(value As String)
             ' The value must hold at least 24 characters. A shorter string throws

@@ -237,7 +237,7 @@ Public Class Utils
         End If
 
         'データ数分割
-        Dim valData() As String = value.ToString.Split(Convert.ToChar("."))
+        Dim valData() As String = value.Split("."c)
 
         '整数部分の桁数チェック
         If valData(0).Length > intDigit Then
@@ -247,7 +247,7 @@ Public Class Utils
         '小数点以下桁数がある場合
         If valData.Length = 2 Then
             '末尾の0は無視する
-            valData(1) = valData(1).TrimEnd(Convert.ToChar("0"))
+            valData(1) = valData(1).TrimEnd("0"c)
 
             '小数点以下桁数チェック
             If valData(1).Length > decDigit Then

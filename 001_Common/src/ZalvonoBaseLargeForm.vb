@@ -25,9 +25,9 @@ Public Class ZalvonoBaseLargeForm
         ' Registration and title lookup run only at runtime and use the runtime type name, so each
         ' derived form is looked up under its own class name.
         If Not Me.DesignMode Then
-            Call setZalvonoGamen(Me.GetType().Name.ToString())
-            Me.Text = getZalvonoGamenName(Me.GetType().Name.ToString)
-            Me.lblFormTitle.Text = getZalvonoGamenName(Me.GetType().Name.ToString)
+            Call setZalvonoGamen(Me.GetType().Name)
+            Me.Text = getZalvonoGamenName(Me.GetType().Name)
+            Me.lblFormTitle.Text = getZalvonoGamenName(Me.GetType().Name)
             ' 画面Noを登録
             FormHeader.GamenNameDisp()
         End If

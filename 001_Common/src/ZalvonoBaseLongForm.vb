@@ -90,13 +90,13 @@ Public Class ZalvonoBaseLongForm
         ' name.
         If (Me.DesignMode = False) Then
             'ヘッダーモジュールへフォーム名登録
-            ZalvonoHeaderModule.setZalvonoGamen(Me.GetType.Name.ToString)
+            ZalvonoHeaderModule.setZalvonoGamen(Me.GetType.Name)
 
             'フォーム名を設定
-            Me.Text = ZalvonoHeaderModule.getZalvonoGamenName(Me.GetType.Name.ToString)
+            Me.Text = ZalvonoHeaderModule.getZalvonoGamenName(Me.GetType.Name)
             ' GetType returns the most-derived class, so each screen shows its own registered
             ' name.
-            Me.lblFormTitle.Text = ZalvonoHeaderModule.getZalvonoGamenName(Me.GetType.Name.ToString)
+            Me.lblFormTitle.Text = ZalvonoHeaderModule.getZalvonoGamenName(Me.GetType.Name)
             FormHeader.GamenNameDisp()
         End If
 
