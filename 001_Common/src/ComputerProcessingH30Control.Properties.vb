@@ -98,8 +98,7 @@ Partial Public Class ComputerProcessingH30Control
             ZEN_KANKYO_JISSEKI_6.ReadOnly = value
             ZEN_KANKYO_JISSEKI_7.ReadOnly = value
 
-            ' There are 19 ZEN_UKENO and 19 UKENO boxes. AllReadOnly is the only shown code that
-            ' touches them.
+            ' There are 19 ZEN_UKENO and 19 UKENO boxes.
             ZEN_UKENO_1.ReadOnly = value
             ZEN_UKENO_2.ReadOnly = value
             ZEN_UKENO_3.ReadOnly = value

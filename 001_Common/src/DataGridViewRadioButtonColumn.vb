@@ -49,14 +49,14 @@ Public Class DataGridViewRadioButtonCell
 
 	Protected Overrides Function GetFormattedValue(ByVal value As Object, ByVal rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, _
 		ByVal valueTypeConverter As TypeConverter, ByVal formattedValueTypeConverter As TypeConverter, ByVal context As DataGridViewDataErrorContexts) As Object
-		Return _val(value)
+		Return IsChecked(value)
 	End Function
 
     ''' <summary>
     ''' DBNull, Nothing and values that cannot be converted all count as unchecked. For example,
     ''' integer 1 gives True, while the string "yes" throws inside Convert and gives False.
     ''' </summary>
-    Private Shared Function _val(v As Object) As Boolean
+    Private Shared Function IsChecked(v As Object) As Boolean
         Try
             Return (Not IsDBNull(v)) AndAlso (Not IsNothing(v)) AndAlso Convert.ToBoolean(v)
         Catch ex As Exception
@@ -87,7 +87,7 @@ Public Class DataGridViewRadioButtonCell
             ' This centres the radio in the cell. For a 41-wide cell, (41 - 16) / 2 = 12.5, and
             ' CInt rounds that to 12.
             Dim radioBounds As New Rectangle(New Point(CInt(cellBounds.Left + (cellBounds.Width - RADIO_SIZE) / 2), CInt(cellBounds.Top + (cellBounds.Height - RADIO_SIZE) / 2)), New Size(RADIO_SIZE, RADIO_SIZE))
-            Dim _radio As Boolean = DataGridViewRadioButtonCell._val(value)
+            Dim _radio As Boolean = DataGridViewRadioButtonCell.IsChecked(value)
 			ControlPaint.DrawRadioButton(graphics, radioBounds, If(_radio, ButtonState.Checked, ButtonState.Inactive))
 		End If
 	End Sub
@@ -122,7 +122,7 @@ Public Class DataGridViewRadioButtonCell
                     Dim currentCheckedValue As Boolean = If(row.Index = rowIndex, True, False)
                     ' Only cells whose value actually changes get written, raise an event and are
                     ' repainted.
-                    If Not _val(currentCell.Value) = currentCheckedValue Then
+                    If Not IsChecked(currentCell.Value) = currentCheckedValue Then
                         currentCell.Value = currentCheckedValue
                         ' The event arguments always name the clicked cell, not the cell being
                         ' changed.

@@ -62,25 +62,25 @@ Public Class NumberInput
         End If
 
         '小数入力チェック
-        Dim NewCaret As Integer
+        Dim delimiterPosition As Integer
         ' InStr is 1-based. For "12.3" it returns 3, so Substring(0, 2) is "12" and Substring(3)
         ' is "3".
-        NewCaret = InStr(Me.Text, DECIMAL_DELIMITER)
+        delimiterPosition = InStr(Me.Text, DECIMAL_DELIMITER)
         ' Only the part that holds the caret is checked, on the current text and ignoring the
         ' selection. The +1 counts the key being typed.
-        If NewCaret > 0 Then
+        If delimiterPosition > 0 Then
             '整数部の長さを超えていないかチェック
             '小数点部を除く
             '１文字作り終えているので、+1
-            If Me.SelectionStart < NewCaret AndAlso Me.Text.Substring(0, NewCaret - 1).Length + 1 > IntPartLength Then
+            If Me.SelectionStart < delimiterPosition AndAlso Me.Text.Substring(0, delimiterPosition - 1).Length + 1 > IntPartLength Then
                 e.Handled = True
                 Exit Sub
             End If
             '小数点部の長さを超えていないかチェック
             '整数部を除く
             '１文字作り終えているので、+1
-            If NewCaret > 0 Then
-                If Me.SelectionStart >= NewCaret AndAlso Me.Text.Substring(NewCaret).Length + 1 > DecPartLength Then
+            If delimiterPosition > 0 Then
+                If Me.SelectionStart >= delimiterPosition AndAlso Me.Text.Substring(delimiterPosition).Length + 1 > DecPartLength Then
                     e.Handled = True
                     Exit Sub
                 End If

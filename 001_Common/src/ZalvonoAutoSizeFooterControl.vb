@@ -9,7 +9,7 @@ Public Class ZalvonoAutoSizeFooterControl
     End Sub
 
     ' コントロールの大きさが変わった時のイベント
-    Private Sub ZalvonoLargeFooterControl_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
+    Private Sub ZalvonoAutoSizeFooterControl_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         ' アイテム幅調整
         ResizeFooterItem()
     End Sub
